@@ -24,7 +24,6 @@ Partial Public Class Form1
         '西暦入力→和暦返す変換を行う
 
         Dim zyy As Integer
-        Dim zwy As Integer
         Dim syy As Integer
 
         syy = Val(syyTextBox.Text)
@@ -97,8 +96,7 @@ Partial Public Class Form1
 
             ' The count uses only the calendar year of today, so a future year gives a negative
             ' number.
-            zwy = Today.Year
-            swNenMae.Text = (zwy - syy).ToString
+            swNenMae.Text = (Today.Year - syy).ToString
 
         End If
 
@@ -144,10 +142,7 @@ Partial Public Class Form1
 
             'ここで現在の年度を調べて、生まれた年が現在の年度より何年前なのかを表示する
 
-            Dim tyy As Integer
-            tyy = Today.Year
-
-            wsNenMae.Text = (tyy - zyy).ToString
+            wsNenMae.Text = (Today.Year - zyy).ToString
         End If
     End Function
 
